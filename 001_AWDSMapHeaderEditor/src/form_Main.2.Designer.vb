@@ -1,0 +1,51 @@
+Partial Class form_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents box_AI As TextBox
+    Friend WithEvents box_Speed_NC As TextBox
+    Friend WithEvents box_Speed_HC As TextBox
+    Friend WithEvents box_MapNC As TextBox
+    Friend WithEvents text_MapNC As Label
+    Friend WithEvents text_MapHC As Label
+    Friend WithEvents box_MapHC As TextBox
+    Friend WithEvents text_UnitNC As Label
+    Friend WithEvents box_UnitNC As TextBox
+    Friend WithEvents text_UnitHC As Label
+    Friend WithEvents box_UnitHC As TextBox
+    Friend WithEvents text_Dialog4 As Label
+    Friend WithEvents text_Dialog3 As Label
+    Friend WithEvents box_Dialog3 As TextBox
+    Friend WithEvents text_Dialog2 As Label
+    Friend WithEvents box_Dialog2 As TextBox
+    Friend WithEvents text_Dialog1 As Label
+    Friend WithEvents box_Dialog1 As TextBox
+    Friend WithEvents box_Dialog4 As TextBox
+    Friend WithEvents box_Time_HC As TextBox
+    Friend WithEvents box_Time_NC As TextBox
+    Friend WithEvents box_Capt_HC As TextBox
+    Friend WithEvents box_Capt_NC As TextBox
+    Friend WithEvents text_Time_HC As Label
+    Friend WithEvents text_Day_HC As Label
+    Friend WithEvents text_Capt_NC As Label
+    Friend WithEvents text_Capt_HC As Label
+    Friend WithEvents text_Time_NC As Label
+    Friend WithEvents box_Day_HC As TextBox
+    Friend WithEvents box_Day_NC As TextBox
+    Friend WithEvents text_Day_NC As Label
+    Friend WithEvents text_List As Label
+    Friend WithEvents box_List As TextBox
+    Friend WithEvents text_RAM1 As Label
+    Friend WithEvents text_Overlay1 As Label
+    Friend WithEvents box_UnitHC_Overlay As TextBox
+    Friend WithEvents box_UnitNC_Overlay As TextBox
+    Friend WithEvents box_MapHC_Overlay As TextBox
+    Friend WithEvents box_MapNC_Overlay As TextBox
+    Friend WithEvents button_Overlay As Button
+    Friend WithEvents button_RAM As Button
+    Friend WithEvents text_Overlay2 As Label
+    Friend WithEvents text_RAM2 As Label
+    Friend WithEvents box_Dialog4_Overlay As TextBox
+    Friend WithEvents box_Dialog3_Overlay As TextBox
+    Friend WithEvents box_Dialog2_Overlay As TextBox
+    Friend WithEvents box_Dialog1_Overlay As TextBox
+End Class
