@@ -33,36 +33,30 @@ Partial Class form_Main
     Friend WithEvents box_Units11_Mov As Label
     Friend WithEvents box_Units11_Def As Label
     Friend WithEvents box_Units11_Fir As Label
-    Friend WithEvents box_Units11 As TextBox
     Friend WithEvents text_Units10 As Label
     Friend WithEvents box_Units10_Ran As Label
     Friend WithEvents box_Units10_Mov As Label
     Friend WithEvents box_Units10_Def As Label
     Friend WithEvents box_Units10_Fir As Label
-    Friend WithEvents box_Units10 As TextBox
     Friend WithEvents text_Units9 As Label
     Friend WithEvents box_Units9_Ran As Label
     Friend WithEvents box_Units9_Mov As Label
     Friend WithEvents box_Units9_Def As Label
     Friend WithEvents box_Units9_Fir As Label
-    Friend WithEvents box_Units9 As TextBox
     Friend WithEvents text_Units8 As Label
     Friend WithEvents box_Units8_Ran As Label
     Friend WithEvents box_Units8_Mov As Label
     Friend WithEvents box_Units8_Def As Label
     Friend WithEvents box_Units8_Fir As Label
-    Friend WithEvents box_Units8 As TextBox
     Friend WithEvents text_Units7 As Label
     Friend WithEvents box_Units7_Ran As Label
     Friend WithEvents box_Units7_Mov As Label
     Friend WithEvents box_Units7_Def As Label
     Friend WithEvents box_Units7_Fir As Label
-    Friend WithEvents box_Units7 As TextBox
     Friend WithEvents text_Units6 As Label
     Friend WithEvents box_Units6_Ran As Label
     Friend WithEvents box_Units6_Mov As Label
     Friend WithEvents box_Units6_Def As Label
     Friend WithEvents box_Units6_Fir As Label
-    Friend WithEvents box_Units6 As TextBox
     Friend WithEvents text_Units5 As Label
 End Class

@@ -5,7 +5,6 @@ Partial Class form_Main
     Friend WithEvents box_Units5_Mov As Label
     Friend WithEvents box_Units5_Def As Label
     Friend WithEvents box_Units5_Fir As Label
-    Friend WithEvents box_Units5 As TextBox
     Friend WithEvents text_Units4 As Label
     Friend WithEvents box_Units4_Ran As Label
     Friend WithEvents box_Units4_Mov As Label
@@ -16,13 +15,11 @@ Partial Class form_Main
     Friend WithEvents box_Units3_Mov As Label
     Friend WithEvents box_Units3_Def As Label
     Friend WithEvents box_Units3_Fir As Label
-    Friend WithEvents box_Units3 As TextBox
     Friend WithEvents text_Units2 As Label
     Friend WithEvents box_Units2_Ran As Label
     Friend WithEvents box_Units2_Mov As Label
     Friend WithEvents box_Units2_Def As Label
     Friend WithEvents box_Units2_Fir As Label
-    Friend WithEvents box_Units2 As TextBox
     Friend WithEvents frame_Edit As CustomGroupBox
     Friend WithEvents button_Save2 As Button
     Friend WithEvents number_Ran As NumericUpDown

@@ -404,11 +404,13 @@ Partial Public Class form_Main
     End Sub
 
     ''' <summary>
-    ''' Filters typed characters for box_Units1, the only box this handler is attached to. A
+    ''' Filters typed characters for all eleven offset boxes, box_Units1 to box_Units11. A
     ''' character passes when its uppercase form is a hex digit or when it is backspace. Lowercase
     ''' letters pass but are kept as typed, not converted.
     ''' </summary>
-    Private Sub box_Units1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles box_Units1.KeyPress
+    Private Sub box_Units1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles box_Units1.KeyPress,
+        box_Units2.KeyPress, box_Units3.KeyPress, box_Units4.KeyPress, box_Units5.KeyPress, box_Units6.KeyPress,
+        box_Units7.KeyPress, box_Units8.KeyPress, box_Units9.KeyPress, box_Units10.KeyPress, box_Units11.KeyPress
         If Not "0123456789ABCDEF".Contains(Char.ToUpper(e.KeyChar)) AndAlso e.KeyChar <> vbBack Then
             e.Handled = True
             ' Setting Handled stops the box from taking the character, and the beep tells the user

@@ -163,6 +163,50 @@ Partial Public Class form_Main
         MessageBox.Show(Save_Message, Save_Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
+    ''' <summary>
+    ''' A click on a unit's name loads that row into the edit frame: its offset and its four shown
+    ''' values. The rows' offset boxes stay disabled until Load Offsets, and until then a click
+    ''' does nothing.
+    ''' </summary>
+    Private Sub text_Units_Click(sender As Object, e As EventArgs) Handles text_Units1.Click, text_Units2.Click,
+        text_Units3.Click, text_Units4.Click, text_Units5.Click, text_Units6.Click, text_Units7.Click,
+        text_Units8.Click, text_Units9.Click, text_Units10.Click, text_Units11.Click
+        ' text_UnitsN names row N, whose controls are box_UnitsN, box_UnitsN_Fir and so on.
+        Dim row As String = DirectCast(sender, Label).Name.Replace("text_", "box_")
+        If Not frame_Units.Controls(row).Enabled Then Exit Sub
+
+        box_Off.Text = frame_Units.Controls(row).Text
+        number_Fir.Value = CInt(frame_Units.Controls(row & "_Fir").Text)
+        number_Def.Value = CInt(frame_Units.Controls(row & "_Def").Text)
+        number_Mov.Value = CInt(frame_Units.Controls(row & "_Mov").Text)
+        number_Ran.Value = CInt(frame_Units.Controls(row & "_Ran").Text)
+        number_Fir.Enabled = True
+        number_Def.Enabled = True
+        number_Mov.Enabled = True
+        number_Ran.Enabled = True
+        button_Save2.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Writes the four edited values as Short at the unit's data offset, the positions +1, +3, +5
+    ''' and +7 that button_Load_Click reads them from.
+    ''' </summary>
+    Private Sub button_Save2_Click(sender As Object, e As EventArgs) Handles button_Save2.Click
+        unit_Edit(1) = number_Fir.Value
+        unit_Edit(2) = number_Def.Value
+        unit_Edit(3) = number_Mov.Value
+        unit_Edit(4) = number_Ran.Value
+        Offset_ARM9 = Convert.ToInt32(box_Off.Text, 16)
+
+        FileOpen(1, Over_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
+        FilePut(1, unit_Edit(1), Offset_ARM9 + 1) 'Firepower.
+        FilePut(1, unit_Edit(2), Offset_ARM9 + 3) 'Defense.
+        FilePut(1, unit_Edit(3), Offset_ARM9 + 5) 'Movement.
+        FilePut(1, unit_Edit(4), Offset_ARM9 + 7) 'Range.
+        FileClose(1)
+        MessageBox.Show(Save_Message, Save_Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
 #Region "Form Garbage I Didn't Write And Probably Never Will"
 
     ''' <summary>
