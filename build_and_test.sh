@@ -9,4 +9,5 @@ for part in 001_AWDSMapHeaderEditor 002_AWDSCOtextPointers 003_AWDSCOUnitsStatis
     dotnet build "$part/tests"
     tests+=("$part"/tests/bin/Debug/net48/*.Tests.dll)
 done
+export ALSA_CONFIG_PATH="$PWD/test_support/asound.conf"
 mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "${tests[@]}" -parallel none

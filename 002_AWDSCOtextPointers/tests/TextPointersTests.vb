@@ -18,11 +18,7 @@ Public Class TextPointersTests
                 BitConverter.GetBytes(36361568 + &H200 + n).CopyTo(data, Group2 + 4 * n)
             End If
         Next
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Dim name As String = Path.Combine(folder, "overlay_0000.bin")
-        File.WriteAllBytes(name, data)
-        Return name
+        Return Write_File("overlay_0000.bin", data)
     End Function
 
     ''' <summary>
@@ -101,6 +97,8 @@ Public Class TextPointersTests
             Assert.True(main.IsDisposed)
         Finally
             My.Forms.form_Main = Nothing
+            ' Application.Exit also posted a quit message, which would end the next modal loop.
+            Application.DoEvents()
         End Try
     End Sub
 End Class

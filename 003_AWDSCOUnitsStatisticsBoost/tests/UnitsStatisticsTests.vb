@@ -32,11 +32,7 @@ Public Class UnitsStatisticsTests
                 BitConverter.GetBytes(stats(i)).CopyTo(data, Data_Offset(unit) + 2 * i)
             Next
         Next
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Dim name As String = Path.Combine(folder, "arm9.bin")
-        File.WriteAllBytes(name, data)
-        Return name
+        Return Write_File("arm9.bin", data)
     End Function
 
     ''' <summary>
@@ -56,13 +52,6 @@ Public Class UnitsStatisticsTests
     Private Shared Function Row(ByVal Name As String) As Control
         Return form_Main.frame_Units.Controls(Name)
     End Function
-
-    ''' <summary>
-    ''' Raises a control's event as a user's action does, through its protected On... method.
-    ''' </summary>
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        GetType(Control).GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {Args})
-    End Sub
 
     <Fact>
     Public Sub Start_OpensWithItsResourcesInTheUSRegion()
