@@ -89,9 +89,7 @@ Partial Public Class form_Main
 
             ' The name table has one 4-byte entry per MapID, not per loop index. For example,
             ' MapID 3 writes at Name_Pointers + 13. If two maps share a MapID, the later map's
-            ' MapName wins.
-            FilePut(1, MapName(CShort(Loop_Number)), Name_Pointers + 1 + (4 * MapID(CShort(Loop_Number))))
-
+            ' MapName wins. Europe has no name table, so nothing is written there.
             If EU_Region = "Yes" Then
             Else
                 FilePut(1, MapName(CShort(Loop_Number)), Name_Pointers + 1 + (4 * MapID(CShort(Loop_Number))))
