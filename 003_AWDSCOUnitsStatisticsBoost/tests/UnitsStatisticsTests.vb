@@ -104,9 +104,9 @@ Public Class UnitsStatisticsTests
         Try
             Open_And_Load(2)
             For unit As Integer = 1 To 10
-                Assert.Equal(Hex(Data_Offset(unit)), Row("box_Units" & unit).Text)
-                Assert.Equal({CStr(10 + unit), CStr(-unit), "1", "-1"},
-                             {"_Fir", "_Def", "_Mov", "_Ran"}.Select(Function(s) Row("box_Units" & unit & s).Text))
+                Dim box As String = "box_Units" & unit
+                Assert.Equal(Hex(Data_Offset(unit)), Row(box).Text)
+                Assert.Equal({CStr(10 + unit), CStr(-unit), "1", "-1"}, {"_Fir", "_Def", "_Mov", "_Ran"}.Select(Function(s) Row(box & s).Text))
             Next
             Assert.Equal("16E03C", form_Main.box_Units11.Text)
             Assert.Equal({"0", "0", "0", "0"}, {"_Fir", "_Def", "_Mov", "_Ran"}.Select(Function(s) Row("box_Units11" & s).Text))
