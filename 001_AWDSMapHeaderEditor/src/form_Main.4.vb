@@ -378,16 +378,19 @@ Partial Public Class form_Main
     ''' <summary>
     ''' This runs on every keystroke and whenever code sets Text, so the map entry is rewritten
     ''' after each digit. Typing 123 stores 1, then 12, then 123. KeyPress checks only typed keys,
-    ''' so text set by code or pasted arrives here unchecked.
+    ''' so text set by code or pasted arrives here unchecked. Text that does not parse into the
+    ''' field's type is refused: the box shows the stored value again, as in every handler below.
     ''' </summary>
     Private Sub box_Name_TextChanged(sender As Object, e As EventArgs) Handles box_Name.TextChanged
         ' An empty box stores 0 because CShort of an empty string throws InvalidCastException. As
         ' a result, a cleared field cannot be told apart from one holding 0.
         If String.IsNullOrEmpty(box_Name.Text) Then
             MapID(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Name.Text, Nothing) Then
+            box_Name.Text = MapID(Map_Selected)
         Else
             ' CShort accepts 0 to 32767 from a digit-only box. A digit that pushes past that, as
-            ' in 40000, throws OverflowException. Leading zeros are not kept: 007 stores 7.
+            ' in 40000, is refused above. Leading zeros are not kept: 007 stores 7.
             MapID(Map_Selected) = CShort(box_Name.Text)
         End If
     End Sub
@@ -395,6 +398,8 @@ Partial Public Class form_Main
     Private Sub box_Top_TextChanged(sender As Object, e As EventArgs) Handles box_Top.TextChanged
         If String.IsNullOrEmpty(box_Top.Text) Then
             TopMap(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Top.Text, Nothing) Then
+            box_Top.Text = TopMap(Map_Selected)
         Else
             ' This has the same Short range as the map ID: up to 32767.
             TopMap(Map_Selected) = CShort(box_Top.Text)
@@ -404,9 +409,11 @@ Partial Public Class form_Main
     Private Sub box_Deployed_TextChanged(sender As Object, e As EventArgs) Handles box_Deployed.TextChanged
         If String.IsNullOrEmpty(box_Deployed.Text) Then
             Deployed(Map_Selected) = 0
+        ElseIf Not Byte.TryParse(box_Deployed.Text, Nothing) Then
+            box_Deployed.Text = Deployed(Map_Selected)
         Else
-            ' The Byte range is 0 to 255. 25 is stored, but a third digit giving 256 or more
-            ' throws OverflowException.
+            ' The Byte range is 0 to 255. 25 is stored, but a third digit giving 256 or more is
+            ' refused.
             Deployed(Map_Selected) = CByte(box_Deployed.Text)
         End If
     End Sub
@@ -414,6 +421,8 @@ Partial Public Class form_Main
     Private Sub box_AI_TextChanged(sender As Object, e As EventArgs) Handles box_AI.TextChanged
         If String.IsNullOrEmpty(box_AI.Text) Then
             Build_AI(Map_Selected) = 0
+        ElseIf Not Byte.TryParse(box_AI.Text, Nothing) Then
+            box_AI.Text = Build_AI(Map_Selected)
         Else
             ' This has the same 0 to 255 limit as Deployed.
             Build_AI(Map_Selected) = CByte(box_AI.Text)
@@ -423,6 +432,8 @@ Partial Public Class form_Main
     Private Sub box_Speed_NC_TextChanged(sender As Object, e As EventArgs) Handles box_Speed_NC.TextChanged
         If String.IsNullOrEmpty(box_Speed_NC.Text) Then
             Speed_NC(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Speed_NC.Text, Nothing) Then
+            box_Speed_NC.Text = Speed_NC(Map_Selected)
         Else
             ' Speeds are Short, so values up to 32767 fit, unlike the Byte fields.
             Speed_NC(Map_Selected) = CShort(box_Speed_NC.Text)
@@ -432,6 +443,8 @@ Partial Public Class form_Main
     Private Sub box_Speed_HC_TextChanged(sender As Object, e As EventArgs) Handles box_Speed_HC.TextChanged
         If String.IsNullOrEmpty(box_Speed_HC.Text) Then
             Speed_HC(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Speed_HC.Text, Nothing) Then
+            box_Speed_HC.Text = Speed_HC(Map_Selected)
         Else
             Speed_HC(Map_Selected) = CShort(box_Speed_HC.Text)
         End If
@@ -442,11 +455,13 @@ Partial Public Class form_Main
             ' An empty hex box also stores 0, because Convert.ToInt32 of an empty string with base
             ' 16 throws.
             Map_Offset_NC(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_MapNC.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_MapNC.Text = Hex(Map_Offset_NC(Map_Selected))
         Else
             ' This parses base 16 into a signed Int32, so 1A00 gives 6656 and up to eight digits
             ' fit. From 80000000 upward the result comes back negative instead of failing:
-            ' 80000000 gives -2147483648 and FFFFFFFF gives -1. A ninth significant digit throws
-            ' OverflowException.
+            ' 80000000 gives -2147483648 and FFFFFFFF gives -1. A ninth significant digit is
+            ' refused.
             Map_Offset_NC(Map_Selected) = Convert.ToInt32(box_MapNC.Text, 16)
         End If
     End Sub
@@ -454,6 +469,8 @@ Partial Public Class form_Main
     Private Sub box_MapHC_TextChanged(sender As Object, e As EventArgs) Handles box_MapHC.TextChanged
         If String.IsNullOrEmpty(box_MapHC.Text) Then
             Map_Offset_HC(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_MapHC.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_MapHC.Text = Hex(Map_Offset_HC(Map_Selected))
         Else
             ' This uses the same parse as the normal offset: eight hex digits at most, with the
             ' top bit giving a negative number.
@@ -464,6 +481,8 @@ Partial Public Class form_Main
     Private Sub box_UnitNC_TextChanged(sender As Object, e As EventArgs) Handles box_UnitNC.TextChanged
         If String.IsNullOrEmpty(box_UnitNC.Text) Then
             Unit_Offset_NC(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_UnitNC.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_UnitNC.Text = Hex(Unit_Offset_NC(Map_Selected))
         Else
             ' Unit offsets follow the same hex rules as map offsets.
             Unit_Offset_NC(Map_Selected) = Convert.ToInt32(box_UnitNC.Text, 16)
@@ -473,6 +492,8 @@ Partial Public Class form_Main
     Private Sub box_UnitHC_TextChanged(sender As Object, e As EventArgs) Handles box_UnitHC.TextChanged
         If String.IsNullOrEmpty(box_UnitHC.Text) Then
             Unit_Offset_HC(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_UnitHC.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_UnitHC.Text = Hex(Unit_Offset_HC(Map_Selected))
         Else
             Unit_Offset_HC(Map_Selected) = Convert.ToInt32(box_UnitHC.Text, 16)
         End If
@@ -481,6 +502,8 @@ Partial Public Class form_Main
     Private Sub box_Dialog1_TextChanged(sender As Object, e As EventArgs) Handles box_Dialog1.TextChanged
         If String.IsNullOrEmpty(box_Dialog1.Text) Then
             Dialog_1(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_Dialog1.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_Dialog1.Text = Hex(Dialog_1(Map_Selected))
         Else
             ' Dialog values follow the same hex rules: 00FF gives 255, and leading zeros are
             ' dropped.
@@ -491,6 +514,8 @@ Partial Public Class form_Main
     Private Sub box_Dialog2_TextChanged(sender As Object, e As EventArgs) Handles box_Dialog2.TextChanged
         If String.IsNullOrEmpty(box_Dialog2.Text) Then
             Dialog_2(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_Dialog2.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_Dialog2.Text = Hex(Dialog_2(Map_Selected))
         Else
             Dialog_2(Map_Selected) = Convert.ToInt32(box_Dialog2.Text, 16)
         End If
@@ -499,6 +524,8 @@ Partial Public Class form_Main
     Private Sub box_Dialog3_TextChanged(sender As Object, e As EventArgs) Handles box_Dialog3.TextChanged
         If String.IsNullOrEmpty(box_Dialog3.Text) Then
             Dialog_3(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_Dialog3.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_Dialog3.Text = Hex(Dialog_3(Map_Selected))
         Else
             Dialog_3(Map_Selected) = Convert.ToInt32(box_Dialog3.Text, 16)
         End If
@@ -507,6 +534,8 @@ Partial Public Class form_Main
     Private Sub box_Dialog4_TextChanged(sender As Object, e As EventArgs) Handles box_Dialog4.TextChanged
         If String.IsNullOrEmpty(box_Dialog4.Text) Then
             Dialog_4(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_Dialog4.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_Dialog4.Text = Hex(Dialog_4(Map_Selected))
         Else
             Dialog_4(Map_Selected) = Convert.ToInt32(box_Dialog4.Text, 16)
         End If
@@ -515,6 +544,8 @@ Partial Public Class form_Main
     Private Sub box_List_TextChanged(sender As Object, e As EventArgs) Handles box_List.TextChanged
         If String.IsNullOrEmpty(box_List.Text) Then
             CO_List(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_List.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_List.Text = Hex(CO_List(Map_Selected))
         Else
             ' CO_List is a hex value read from text, unlike the CO drop-downs, which store a Byte
             ' list value.
@@ -525,8 +556,10 @@ Partial Public Class form_Main
     Private Sub box_Day_NC_TextChanged(sender As Object, e As EventArgs) Handles box_Day_NC.TextChanged
         If String.IsNullOrEmpty(box_Day_NC.Text) Then
             Day_NC(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Day_NC.Text, Nothing) Then
+            box_Day_NC.Text = Day_NC(Map_Selected)
         Else
-            ' Days are Short, so the limit is 32767 and a larger number throws OverflowException.
+            ' Days are Short, so the limit is 32767 and a larger number is refused.
             Day_NC(Map_Selected) = CShort(box_Day_NC.Text)
         End If
     End Sub
@@ -534,6 +567,8 @@ Partial Public Class form_Main
     Private Sub box_Day_HC_TextChanged(sender As Object, e As EventArgs) Handles box_Day_HC.TextChanged
         If String.IsNullOrEmpty(box_Day_HC.Text) Then
             Day_HC(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Day_HC.Text, Nothing) Then
+            box_Day_HC.Text = Day_HC(Map_Selected)
         Else
             Day_HC(Map_Selected) = CShort(box_Day_HC.Text)
         End If
@@ -542,6 +577,8 @@ Partial Public Class form_Main
     Private Sub box_Capt_NC_TextChanged(sender As Object, e As EventArgs) Handles box_Capt_NC.TextChanged
         If String.IsNullOrEmpty(box_Capt_NC.Text) Then
             Capt_NC(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Capt_NC.Text, Nothing) Then
+            box_Capt_NC.Text = Capt_NC(Map_Selected)
         Else
             ' Captures share the Short range of days.
             Capt_NC(Map_Selected) = CShort(box_Capt_NC.Text)
@@ -551,6 +588,8 @@ Partial Public Class form_Main
     Private Sub box_Capt_HC_TextChanged(sender As Object, e As EventArgs) Handles box_Capt_HC.TextChanged
         If String.IsNullOrEmpty(box_Capt_HC.Text) Then
             Capt_HC(Map_Selected) = 0
+        ElseIf Not Short.TryParse(box_Capt_HC.Text, Nothing) Then
+            box_Capt_HC.Text = Capt_HC(Map_Selected)
         Else
             Capt_HC(Map_Selected) = CShort(box_Capt_HC.Text)
         End If
@@ -559,9 +598,11 @@ Partial Public Class form_Main
     Private Sub box_Time_NC_TextChanged(sender As Object, e As EventArgs) Handles box_Time_NC.TextChanged
         If String.IsNullOrEmpty(box_Time_NC.Text) Then
             Time_NC(Map_Selected) = 0
+        ElseIf Not Byte.TryParse(box_Time_NC.Text, Nothing) Then
+            box_Time_NC.Text = Time_NC(Map_Selected)
         Else
             ' Times are stored as Byte while days and captures use Short, so this box holds at
-            ' most 255 and 256 throws OverflowException.
+            ' most 255 and 256 is refused.
             Time_NC(Map_Selected) = CByte(box_Time_NC.Text)
         End If
     End Sub
@@ -569,6 +610,8 @@ Partial Public Class form_Main
     Private Sub box_Time_HC_TextChanged(sender As Object, e As EventArgs) Handles box_Time_HC.TextChanged
         If String.IsNullOrEmpty(box_Time_HC.Text) Then
             Time_HC(Map_Selected) = 0
+        ElseIf Not Byte.TryParse(box_Time_HC.Text, Nothing) Then
+            box_Time_HC.Text = Time_HC(Map_Selected)
         Else
             ' This has the same 0 to 255 limit as the other time field.
             Time_HC(Map_Selected) = CByte(box_Time_HC.Text)
@@ -578,6 +621,8 @@ Partial Public Class form_Main
     Private Sub box_Name_RAM_TextChanged(sender As Object, e As EventArgs) Handles box_Name_RAM.TextChanged
         If String.IsNullOrEmpty(box_Name_RAM.Text) Then
             MapName(Map_Selected) = 0
+        ElseIf Not Integer.TryParse(box_Name_RAM.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+            box_Name_RAM.Text = Hex(MapName(Map_Selected))
         Else
             ' MapName receives a number parsed from hex, not the typed characters themselves. AB
             ' stores 171.

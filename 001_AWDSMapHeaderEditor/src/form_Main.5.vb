@@ -123,8 +123,8 @@ Partial Public Class form_Main
     Private Sub button_Overlay_Click(sender         As Object,
                                      e              As EventArgs) Handles button_Overlay.Click
 
-        ' Blank boxes become "0" so Convert.ToInt32 has text to parse. Any other text that is not
-        ' hex still throws.
+        ' Blank boxes become "0" so Convert.ToInt32 has text to parse. Text that is not hex never
+        ' stays in these boxes, as their TextChanged handlers refuse it.
         If String.IsNullOrEmpty(box_MapNC.Text)     Then box_MapNC.Text     = 0
         If String.IsNullOrEmpty(box_MapHC.Text)     Then box_MapHC.Text     = 0
 
@@ -193,6 +193,17 @@ Partial Public Class form_Main
 
         If String.IsNullOrEmpty(box_List_Overlay.Text)      Then box_List_Overlay.Text      = 0
         If String.IsNullOrEmpty(box_Name_Overlay.Text)      Then box_Name_Overlay.Text      = 0
+
+        ' The overlay boxes filter only typed keys, so pasted text that is not hex, or more than
+        ' eight hex digits, stops the conversion here, before any box changes.
+        For Each loBox As TextBox In {box_MapNC_Overlay, box_MapHC_Overlay, box_UnitNC_Overlay, box_UnitHC_Overlay,
+                                      box_Dialog1_Overlay, box_Dialog2_Overlay, box_Dialog3_Overlay, box_Dialog4_Overlay,
+                                      box_List_Overlay, box_Name_Overlay}
+            If Not Integer.TryParse(loBox.Text, Globalization.NumberStyles.AllowHexSpecifier, Nothing, Nothing) Then
+                System.Media.SystemSounds.Beep.Play()
+                Exit Sub
+            End If
+        Next
 
         ' Reverse direction: adds the same bases back, so a value that passed the range check
         ' converts back to the address it came from.

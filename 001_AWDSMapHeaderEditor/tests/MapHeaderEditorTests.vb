@@ -247,6 +247,33 @@ Public Class MapHeaderEditorTests
     End Sub
 
     <Fact>
+    Public Sub Editing_RefusesANumberTooLargeForItsFieldAndPastedLetters()
+        form_Main.Show()
+        Try
+            Dim data As Byte() = Overlay_Data(US_Headers, US_Names)
+            Dim name As String = Write_File("overlay_0000.bin", data)
+            Open_Overlay(name)
+            For f As Integer = 0 To Fields.Length - 1
+                If Fields(f).Control.StartsWith("box_") Then
+                    Dim too_Large As String = If(Fields(f).Width = 1, "256", If(Fields(f).Width = 2, "40000", "123456789"))
+                    For Each text As String In {too_Large, "1x"}
+                        form_Main.Controls(Fields(f).Control).Text = text
+                        Assert.True(Value(f, 0) = Shown(f), Fields(f).Control & " " & text)
+                    Next
+                End If
+            Next
+            form_Main.box_Name_RAM.Text = "123456789"
+            Assert.Equal("23003FC", form_Main.box_Name_RAM.Text)
+            Using answer As New ModalAnswer()
+                form_Main.Save.PerformClick()
+            End Using
+            Assert.Equal(data, File.ReadAllBytes(name))
+        Finally
+            My.Forms.form_Main = Nothing
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Save_WritesEachFieldBackAndNoOtherByte()
         form_Main.Show()
         Try
@@ -292,7 +319,10 @@ Public Class MapHeaderEditorTests
             form_Main.box_MapNC.Text = Hex(US_Overlay + &H1234)
             form_Main.box_List.Text = "2101234"
             form_Main.box_Dialog1.Text = "10"
+            ' Text that is not hex, as pasted, is refused, so the stored value is converted.
+            form_Main.box_Dialog3.Text = "XYZ"
             form_Main.button_Overlay.PerformClick()
+            Assert.Equal(Hex(Value(2, 0) - US_Overlay), form_Main.box_Dialog3_Overlay.Text)
             Assert.Equal("1234", form_Main.box_MapNC_Overlay.Text)
             Assert.Equal("101234", form_Main.box_List_Overlay.Text)
             Assert.Equal("0", form_Main.box_Dialog1_Overlay.Text)
@@ -311,6 +341,11 @@ Public Class MapHeaderEditorTests
             form_Main.box_MapHC_Overlay.Text = "ABC"
             form_Main.box_List_Overlay.Text = "5"
             form_Main.box_Dialog2_Overlay.Text = "0"
+            ' Text that is not hex, as pasted, stops the conversion before any box changes.
+            form_Main.box_UnitNC_Overlay.Text = "XYZ"
+            form_Main.button_RAM.PerformClick()
+            Assert.Equal(Hex(Value(24, 0)), form_Main.box_MapHC.Text)
+            form_Main.box_UnitNC_Overlay.Text = "1"
             form_Main.button_RAM.PerformClick()
             Assert.Equal(Hex(US_Overlay + &HABC), form_Main.box_MapHC.Text)
             Assert.Equal("2000005", form_Main.box_List.Text)

@@ -56,7 +56,7 @@ Public Class form_Main
 
             If Not vChars.Contains(vChar) Then
                 vText = vText.Replace(vChar, String.Empty)
-                vOffset = 1
+                vOffset += 1
             End If
         Next
 

@@ -46,118 +46,122 @@ Partial Public Class form_Main
         Offset_Data_Unit11 = Offset_RAM_Unit11 - 33554432
         ' Write the CO of Unit x if selected option.
         FileOpen(1, Over_Arm.FileName, OpenMode.Binary, OpenAccess.Write)
+        Try
 
-        ' Binary mode makes FilePut's third argument a 1-based byte position, and an Integer is
-        ' written as 4 bytes, so the units sit 4 bytes apart (&HF5, &HF9, &HFD and so on). Each
-        ' slot shifts the whole run by &H80: unit n in slot s goes to CO_Offset + &HF5 + 4*(n-1) +
-        ' &H80*(s-1). A value other than 1, 2 or 3 writes nothing, but the file is still closed
-        ' and the message still shown.
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                ' Example: with CO_Offset 0, unit 1 in slot 1 goes to byte 245, which is
-                ' zero-based offset 244.
-                FilePut(1, Offset_RAM_Unit1, CO_Offset + &HF5)
-            Case 2
-                FilePut(1, Offset_RAM_Unit1, CO_Offset + &H175)
-            Case 3
-                FilePut(1, Offset_RAM_Unit1, CO_Offset + &H1F5)
-        End Select
+            ' Binary mode makes FilePut's third argument a 1-based byte position, and an Integer is
+            ' written as 4 bytes, so the units sit 4 bytes apart (&HF5, &HF9, &HFD and so on). Each
+            ' slot shifts the whole run by &H80: unit n in slot s goes to CO_Offset + &HF5 + 4*(n-1) +
+            ' &H80*(s-1). A value other than 1, 2 or 3 writes nothing, but the file is still closed
+            ' and the message still shown.
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    ' Example: with CO_Offset 0, unit 1 in slot 1 goes to byte 245, which is
+                    ' zero-based offset 244.
+                    FilePut(1, Offset_RAM_Unit1, CO_Offset + &HF5)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit1, CO_Offset + &H175)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit1, CO_Offset + &H1F5)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit2, CO_Offset + &HF9)
-            Case 2
-                FilePut(1, Offset_RAM_Unit2, CO_Offset + &H179)
-            Case 3
-                FilePut(1, Offset_RAM_Unit2, CO_Offset + &H1F9)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit2, CO_Offset + &HF9)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit2, CO_Offset + &H179)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit2, CO_Offset + &H1F9)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit3, CO_Offset + &HFD)
-            Case 2
-                ' Slot 2, unit 3: &HF5 + 8 + &H80 = &H17D, which is byte 381.
-                FilePut(1, Offset_RAM_Unit3, CO_Offset + &H17D)
-            Case 3
-                FilePut(1, Offset_RAM_Unit3, CO_Offset + &H1FD)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit3, CO_Offset + &HFD)
+                Case 2
+                    ' Slot 2, unit 3: &HF5 + 8 + &H80 = &H17D, which is byte 381.
+                    FilePut(1, Offset_RAM_Unit3, CO_Offset + &H17D)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit3, CO_Offset + &H1FD)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit4, CO_Offset + &H101)
-            Case 2
-                FilePut(1, Offset_RAM_Unit4, CO_Offset + &H181)
-            Case 3
-                FilePut(1, Offset_RAM_Unit4, CO_Offset + &H201)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit4, CO_Offset + &H101)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit4, CO_Offset + &H181)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit4, CO_Offset + &H201)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit5, CO_Offset + &H105)
-            Case 2
-                FilePut(1, Offset_RAM_Unit5, CO_Offset + &H185)
-            Case 3
-                FilePut(1, Offset_RAM_Unit5, CO_Offset + &H205)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit5, CO_Offset + &H105)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit5, CO_Offset + &H185)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit5, CO_Offset + &H205)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit6, CO_Offset + &H109)
-            Case 2
-                FilePut(1, Offset_RAM_Unit6, CO_Offset + &H189)
-            Case 3
-                FilePut(1, Offset_RAM_Unit6, CO_Offset + &H209)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit6, CO_Offset + &H109)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit6, CO_Offset + &H189)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit6, CO_Offset + &H209)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit7, CO_Offset + &H10D)
-            Case 2
-                FilePut(1, Offset_RAM_Unit7, CO_Offset + &H18D)
-            Case 3
-                FilePut(1, Offset_RAM_Unit7, CO_Offset + &H20D)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit7, CO_Offset + &H10D)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit7, CO_Offset + &H18D)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit7, CO_Offset + &H20D)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit8, CO_Offset + &H111)
-            Case 2
-                FilePut(1, Offset_RAM_Unit8, CO_Offset + &H191)
-            Case 3
-                FilePut(1, Offset_RAM_Unit8, CO_Offset + &H211)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit8, CO_Offset + &H111)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit8, CO_Offset + &H191)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit8, CO_Offset + &H211)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit9, CO_Offset + &H115)
-            Case 2
-                FilePut(1, Offset_RAM_Unit9, CO_Offset + &H195)
-            Case 3
-                FilePut(1, Offset_RAM_Unit9, CO_Offset + &H215)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit9, CO_Offset + &H115)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit9, CO_Offset + &H195)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit9, CO_Offset + &H215)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit10, CO_Offset + &H119)
-            Case 2
-                FilePut(1, Offset_RAM_Unit10, CO_Offset + &H199)
-            Case 3
-                FilePut(1, Offset_RAM_Unit10, CO_Offset + &H219)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit10, CO_Offset + &H119)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit10, CO_Offset + &H199)
+                Case 3
+                    FilePut(1, Offset_RAM_Unit10, CO_Offset + &H219)
+            End Select
 
-        Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
-            Case 1
-                FilePut(1, Offset_RAM_Unit11, CO_Offset + &H11D)
-            Case 2
-                FilePut(1, Offset_RAM_Unit11, CO_Offset + &H19D)
-            Case 3
-                ' Unit 11 in slot 3 is the last write, at &H21D, so the eleven 4-byte values of
-                ' one slot span bytes &HF5 to &H120 past CO_Offset.
-                FilePut(1, Offset_RAM_Unit11, CO_Offset + &H21D)
-        End Select
+            Select Case CType(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
+                Case 1
+                    FilePut(1, Offset_RAM_Unit11, CO_Offset + &H11D)
+                Case 2
+                    FilePut(1, Offset_RAM_Unit11, CO_Offset + &H19D)
+                Case 3
+                    ' Unit 11 in slot 3 is the last write, at &H21D, so the eleven 4-byte values of
+                    ' one slot span bytes &HF5 to &H120 past CO_Offset.
+                    FilePut(1, Offset_RAM_Unit11, CO_Offset + &H21D)
+            End Select
 
-        ' Closing flushes and releases file number 1, which the next click opens again.
-        FileClose(1)
+        Finally
+            ' Closing flushes and releases file number 1, which the next click opens again, also
+            ' when a write above throws.
+            FileClose(1)
+        End Try
         ' Reached only after every write has succeeded; an exception earlier in the handler skips
         ' it.
         MessageBox.Show(Save_Message, Save_Title, MessageBoxButtons.OK, MessageBoxIcon.Information)
