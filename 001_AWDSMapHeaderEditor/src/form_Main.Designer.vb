@@ -10,7 +10,7 @@ Partial Class form_Main
         File = New ToolStripMenuItem()
         Open = New ToolStripMenuItem()
         Save = New ToolStripMenuItem()
-        Region = New ToolStripMenuItem()
+        menu_Region = New ToolStripMenuItem()
         US = New ToolStripMenuItem()
         EU = New ToolStripMenuItem()
         JP = New ToolStripMenuItem()
@@ -122,7 +122,7 @@ Partial Class form_Main
         ' 
         ' MenuStrip
         ' 
-        MenuStrip.Items.AddRange(New ToolStripItem() {File, Region, About})
+        MenuStrip.Items.AddRange(New ToolStripItem() {File, menu_Region, About})
         MenuStrip.Location = New Point(0, 0)
         MenuStrip.Name = "MenuStrip"
         MenuStrip.Size = New Size(948, 24)
@@ -142,10 +142,10 @@ Partial Class form_Main
         Save.Enabled = False
         Save.Name = "Save"
         ' 
-        ' Region
+        ' menu_Region
         ' 
-        Region.DropDownItems.AddRange(New ToolStripItem() {US, EU, JP})
-        Region.Name = "Region"
+        menu_Region.DropDownItems.AddRange(New ToolStripItem() {US, EU, JP})
+        menu_Region.Name = "menu_Region"
         ' 
         ' US
         ' 
@@ -1172,7 +1172,7 @@ Partial Class form_Main
     Friend WithEvents File As ToolStripMenuItem
     Friend WithEvents Open As ToolStripMenuItem
     Friend WithEvents About As ToolStripMenuItem
-    Friend WithEvents Region As ToolStripMenuItem
+    Friend WithEvents menu_Region As ToolStripMenuItem
     Friend WithEvents US As ToolStripMenuItem
     Friend WithEvents EU As ToolStripMenuItem
     Friend WithEvents JP As ToolStripMenuItem

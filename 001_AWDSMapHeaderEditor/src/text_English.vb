@@ -24,7 +24,7 @@ Module text_English
         form_Main.button_Overlay.Text = "Convert all WRAM offsets" & vbNewLine & "to OVERLAY offsets"
         form_Main.button_RAM.Text = "Convert all OVERLAY offsets" & vbNewLine & "to WRAM offsets"
         form_Main.File.Text = "File"
-        form_Main.Region.Text = "Region"
+        form_Main.menu_Region.Text = "Region"
         form_Main.About.Text = "About"
         form_Main.Open.Text = "Open overlay"
         form_Main.Save.Text = "Save overlay"

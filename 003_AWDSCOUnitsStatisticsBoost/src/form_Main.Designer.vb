@@ -12,7 +12,7 @@ Partial Class form_Main
         Menu_Strip = New MenuStrip()
         menu_File = New ToolStripMenuItem()
         menu_Arm = New ToolStripMenuItem()
-        Region = New ToolStripMenuItem()
+        menu_Region = New ToolStripMenuItem()
         US = New ToolStripMenuItem()
         EU = New ToolStripMenuItem()
         JP = New ToolStripMenuItem()
@@ -127,7 +127,7 @@ Partial Class form_Main
         ' 
         Menu_Strip.Font = New Font("Segoe UI", 10.2F, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
         Menu_Strip.ImageScalingSize = New Size(20, 20)
-        Menu_Strip.Items.AddRange(New ToolStripItem() {menu_File, Region, menu_About})
+        Menu_Strip.Items.AddRange(New ToolStripItem() {menu_File, menu_Region, menu_About})
         Menu_Strip.Location = New Point(0, 0)
         Menu_Strip.Name = "Menu_Strip"
         Menu_Strip.Size = New Size(1195, 31)
@@ -147,12 +147,12 @@ Partial Class form_Main
         menu_Arm.Size = New Size(105, 28)
         menu_Arm.Text = "A"
         ' 
-        ' Region
+        ' menu_Region
         ' 
-        Region.DropDownItems.AddRange(New ToolStripItem() {US, EU, JP})
-        Region.Name = "Region"
-        Region.Size = New Size(34, 27)
-        Region.Text = "R"
+        menu_Region.DropDownItems.AddRange(New ToolStripItem() {US, EU, JP})
+        menu_Region.Name = "menu_Region"
+        menu_Region.Size = New Size(34, 27)
+        menu_Region.Text = "R"
         ' 
         ' US
         ' 
@@ -1336,7 +1336,7 @@ Partial Class form_Main
     Friend WithEvents Menu_Strip As MenuStrip
     Friend WithEvents menu_File As ToolStripMenuItem
     Friend WithEvents menu_Arm As ToolStripMenuItem
-    Friend WithEvents Region As ToolStripMenuItem
+    Friend WithEvents menu_Region As ToolStripMenuItem
     Friend WithEvents US As ToolStripMenuItem
     Friend WithEvents EU As ToolStripMenuItem
     Friend WithEvents JP As ToolStripMenuItem

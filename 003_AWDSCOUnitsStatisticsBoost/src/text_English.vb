@@ -15,7 +15,7 @@ Module text_English
         form_Main.Region_Title_EU = "Advance Wars: Dual Strike (Europe) - CO Units Statistics"
         form_Main.Region_Title_JP = "ファミコンウォーズＤＳ (Japan) - CO Units Statistics"
         form_Main.menu_File.Text = "File"
-        form_Main.Region.Text = "Region"
+        form_Main.menu_Region.Text = "Region"
         form_Main.menu_About.Text = "About"
         form_Main.menu_Arm.Text = "Open arm9.bin"
         form_Main.US.Text = "USA (ARSE)"
