@@ -13,93 +13,93 @@ Partial Public Class form_Main
         ' therefore already name the map being loaded, or the value lands in another map's entry.
         ' With no item selected, SelectedItem is Nothing and reading Value throws
         ' NullReferenceException.
-        CO_P1(Map_Selected) = CByte(CType(drop_CO1.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        CO_P1(Map_Selected) = CByte(CType(drop_CO1.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_CO2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_CO2.SelectedIndexChanged
-        CO_P2(Map_Selected) = CByte(CType(drop_CO2.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        CO_P2(Map_Selected) = CByte(CType(drop_CO2.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_CO3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_CO3.SelectedIndexChanged
-        CO_P3(Map_Selected) = CByte(CType(drop_CO3.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        CO_P3(Map_Selected) = CByte(CType(drop_CO3.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_CO4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_CO4.SelectedIndexChanged
-        CO_P4(Map_Selected) = CByte(CType(drop_CO4.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        CO_P4(Map_Selected) = CByte(CType(drop_CO4.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Partner1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Partner1.SelectedIndexChanged
-        Partner_P1(Map_Selected) = CByte(CType(drop_Partner1.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Partner_P1(Map_Selected) = CByte(CType(drop_Partner1.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Partner2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Partner2.SelectedIndexChanged
-        Partner_P2(Map_Selected) = CByte(CType(drop_Partner2.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Partner_P2(Map_Selected) = CByte(CType(drop_Partner2.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Partner3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Partner3.SelectedIndexChanged
-        Partner_P3(Map_Selected) = CByte(CType(drop_Partner3.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Partner_P3(Map_Selected) = CByte(CType(drop_Partner3.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Partner4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Partner4.SelectedIndexChanged
-        Partner_P4(Map_Selected) = CByte(CType(drop_Partner4.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Partner_P4(Map_Selected) = CByte(CType(drop_Partner4.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Color1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Color1.SelectedIndexChanged
-        Color_P1(Map_Selected) = CByte(CType(drop_Color1.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Color_P1(Map_Selected) = CByte(CType(drop_Color1.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Color2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Color2.SelectedIndexChanged
-        Color_P2(Map_Selected) = CByte(CType(drop_Color2.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Color_P2(Map_Selected) = CByte(CType(drop_Color2.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Color3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Color3.SelectedIndexChanged
-        Color_P3(Map_Selected) = CByte(CType(drop_Color3.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Color_P3(Map_Selected) = CByte(CType(drop_Color3.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Color4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Color4.SelectedIndexChanged
-        Color_P4(Map_Selected) = CByte(CType(drop_Color4.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Color_P4(Map_Selected) = CByte(CType(drop_Color4.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Team1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Team1.SelectedIndexChanged
-        Team_P1(Map_Selected) = CByte(CType(drop_Team1.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Team_P1(Map_Selected) = CByte(CType(drop_Team1.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Team2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Team2.SelectedIndexChanged
-        Team_P2(Map_Selected) = CByte(CType(drop_Team2.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Team_P2(Map_Selected) = CByte(CType(drop_Team2.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Team3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Team3.SelectedIndexChanged
-        Team_P3(Map_Selected) = CByte(CType(drop_Team3.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Team_P3(Map_Selected) = CByte(CType(drop_Team3.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Team4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Team4.SelectedIndexChanged
-        Team_P4(Map_Selected) = CByte(CType(drop_Team4.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Team_P4(Map_Selected) = CByte(CType(drop_Team4.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Category_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Category.SelectedIndexChanged
-        Category(Map_Selected) = CByte(CType(drop_Category.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Category(Map_Selected) = CByte(CType(drop_Category.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Players_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Players.SelectedIndexChanged
         ' The player count comes from the list value, so what is stored depends only on how the
         ' list items were built.
-        Players(Map_Selected) = CByte(CType(drop_Players.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Players(Map_Selected) = CByte(CType(drop_Players.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Terrain_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Terrain.SelectedIndexChanged
-        Terrain(Map_Selected) = CByte(CType(drop_Terrain.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Terrain(Map_Selected) = CByte(CType(drop_Terrain.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Edge_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Edge.SelectedIndexChanged
-        Edge(Map_Selected) = CByte(CType(drop_Edge.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Edge(Map_Selected) = CByte(CType(drop_Edge.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Weather_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Weather.SelectedIndexChanged
-        Weather(Map_Selected) = CByte(CType(drop_Weather.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Weather(Map_Selected) = CByte(CType(drop_Weather.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 
     Private Sub drop_Fog_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_Fog.SelectedIndexChanged
-        Fog(Map_Selected) = CByte(CType(drop_Fog.SelectedItem, Global.AWDS___Map_Header_Editor.ItemData.ValueDescriptionPair).Value)
+        Fog(Map_Selected) = CByte(CType(drop_Fog.SelectedItem, ItemData.ValueDescriptionPair).Value)
     End Sub
 #End Region
 

@@ -27,78 +27,78 @@ Partial Public Class form_Main
             ' Because positions are 1-based, header byte N sits at Map_Header + N + 1. Here +87 is
             ' header byte 86. CO and partner bytes interleave: CO at 87, 89, 91, 93 and partner at
             ' 88, 90, 92, 94.
-            FilePut(1, CO_P1(CShort(Loop_Number)), Map_Header + 87)
-            FilePut(1, CO_P2(CShort(Loop_Number)), Map_Header + 89)
-            FilePut(1, CO_P3(CShort(Loop_Number)), Map_Header + 91)
-            FilePut(1, CO_P4(CShort(Loop_Number)), Map_Header + 93)
+            FilePut(1, CO_P1(Loop_Number), Map_Header + 87)
+            FilePut(1, CO_P2(Loop_Number), Map_Header + 89)
+            FilePut(1, CO_P3(Loop_Number), Map_Header + 91)
+            FilePut(1, CO_P4(Loop_Number), Map_Header + 93)
 
-            FilePut(1, Partner_P1(CShort(Loop_Number)), Map_Header + 88)
-            FilePut(1, Partner_P2(CShort(Loop_Number)), Map_Header + 90)
-            FilePut(1, Partner_P3(CShort(Loop_Number)), Map_Header + 92)
-            FilePut(1, Partner_P4(CShort(Loop_Number)), Map_Header + 94)
+            FilePut(1, Partner_P1(Loop_Number), Map_Header + 88)
+            FilePut(1, Partner_P2(Loop_Number), Map_Header + 90)
+            FilePut(1, Partner_P3(Loop_Number), Map_Header + 92)
+            FilePut(1, Partner_P4(Loop_Number), Map_Header + 94)
 
-            FilePut(1, Color_P1(CShort(Loop_Number)), Map_Header + 138)
-            FilePut(1, Color_P2(CShort(Loop_Number)), Map_Header + 139)
-            FilePut(1, Color_P3(CShort(Loop_Number)), Map_Header + 140)
-            FilePut(1, Color_P4(CShort(Loop_Number)), Map_Header + 141)
+            FilePut(1, Color_P1(Loop_Number), Map_Header + 138)
+            FilePut(1, Color_P2(Loop_Number), Map_Header + 139)
+            FilePut(1, Color_P3(Loop_Number), Map_Header + 140)
+            FilePut(1, Color_P4(Loop_Number), Map_Header + 141)
 
-            FilePut(1, Team_P1(CShort(Loop_Number)), Map_Header + 143)
-            FilePut(1, Team_P2(CShort(Loop_Number)), Map_Header + 144)
-            FilePut(1, Team_P3(CShort(Loop_Number)), Map_Header + 145)
-            FilePut(1, Team_P4(CShort(Loop_Number)), Map_Header + 146)
+            FilePut(1, Team_P1(Loop_Number), Map_Header + 143)
+            FilePut(1, Team_P2(Loop_Number), Map_Header + 144)
+            FilePut(1, Team_P3(Loop_Number), Map_Header + 145)
+            FilePut(1, Team_P4(Loop_Number), Map_Header + 146)
 
-            FilePut(1, Category(CShort(Loop_Number)), Map_Header + 39)
-            FilePut(1, Players(CShort(Loop_Number)), Map_Header + 37)
+            FilePut(1, Category(Loop_Number), Map_Header + 39)
+            FilePut(1, Players(Loop_Number), Map_Header + 37)
 
-            FilePut(1, Terrain(CShort(Loop_Number)), Map_Header + 27)
-            FilePut(1, Weather(CShort(Loop_Number)), Map_Header + 28)
-            FilePut(1, Fog(CShort(Loop_Number)), Map_Header + 29)
-            FilePut(1, Edge(CShort(Loop_Number)), Map_Header + 26)
+            FilePut(1, Terrain(Loop_Number), Map_Header + 27)
+            FilePut(1, Weather(Loop_Number), Map_Header + 28)
+            FilePut(1, Fog(Loop_Number), Map_Header + 29)
+            FilePut(1, Edge(Loop_Number), Map_Header + 26)
 
             ' MapID and TopMap are Short, so each covers two bytes: 21 to 22 and 17 to 18.
-            FilePut(1, MapID(CShort(Loop_Number)), Map_Header + 21)
-            FilePut(1, TopMap(CShort(Loop_Number)), Map_Header + 17)
+            FilePut(1, MapID(Loop_Number), Map_Header + 21)
+            FilePut(1, TopMap(Loop_Number), Map_Header + 17)
 
-            FilePut(1, Deployed(CShort(Loop_Number)), Map_Header + 25)
+            FilePut(1, Deployed(Loop_Number), Map_Header + 25)
 
-            FilePut(1, Build_AI(CShort(Loop_Number)), Map_Header + 66)
+            FilePut(1, Build_AI(Loop_Number), Map_Header + 66)
             ' Short values, two bytes each, at 45 to 46 and 47 to 48.
-            FilePut(1, Speed_NC(CShort(Loop_Number)), Map_Header + 45)
-            FilePut(1, Speed_HC(CShort(Loop_Number)), Map_Header + 47)
+            FilePut(1, Speed_NC(Loop_Number), Map_Header + 45)
+            FilePut(1, Speed_HC(Loop_Number), Map_Header + 47)
 
             ' Four 4-byte Integers that fill positions 69 to 84 back to back.
-            FilePut(1, Map_Offset_NC(CShort(Loop_Number)), Map_Header + 69)
-            FilePut(1, Map_Offset_HC(CShort(Loop_Number)), Map_Header + 73)
-            FilePut(1, Unit_Offset_NC(CShort(Loop_Number)), Map_Header + 77)
-            FilePut(1, Unit_Offset_HC(CShort(Loop_Number)), Map_Header + 81)
+            FilePut(1, Map_Offset_NC(Loop_Number), Map_Header + 69)
+            FilePut(1, Map_Offset_HC(Loop_Number), Map_Header + 73)
+            FilePut(1, Unit_Offset_NC(Loop_Number), Map_Header + 77)
+            FilePut(1, Unit_Offset_HC(Loop_Number), Map_Header + 81)
 
             ' Four 4-byte Integers at positions 1 to 16, which are header bytes 0 to 15.
-            FilePut(1, Dialog_1(CShort(Loop_Number)), Map_Header + 1)
-            FilePut(1, Dialog_2(CShort(Loop_Number)), Map_Header + 5)
-            FilePut(1, Dialog_3(CShort(Loop_Number)), Map_Header + 9)
-            FilePut(1, Dialog_4(CShort(Loop_Number)), Map_Header + 13)
+            FilePut(1, Dialog_1(Loop_Number), Map_Header + 1)
+            FilePut(1, Dialog_2(Loop_Number), Map_Header + 5)
+            FilePut(1, Dialog_3(Loop_Number), Map_Header + 9)
+            FilePut(1, Dialog_4(Loop_Number), Map_Header + 13)
 
-            FilePut(1, CO_List(CShort(Loop_Number)), Map_Header + 33)
+            FilePut(1, CO_List(Loop_Number), Map_Header + 33)
 
-            FilePut(1, Day_NC(CShort(Loop_Number)), Map_Header + 49)
-            FilePut(1, Day_HC(CShort(Loop_Number)), Map_Header + 51)
-            FilePut(1, Capt_NC(CShort(Loop_Number)), Map_Header + 53)
-            FilePut(1, Capt_HC(CShort(Loop_Number)), Map_Header + 55)
-            FilePut(1, Time_NC(CShort(Loop_Number)), Map_Header + 57)
-            FilePut(1, Time_HC(CShort(Loop_Number)), Map_Header + 61)
+            FilePut(1, Day_NC(Loop_Number), Map_Header + 49)
+            FilePut(1, Day_HC(Loop_Number), Map_Header + 51)
+            FilePut(1, Capt_NC(Loop_Number), Map_Header + 53)
+            FilePut(1, Capt_HC(Loop_Number), Map_Header + 55)
+            FilePut(1, Time_NC(Loop_Number), Map_Header + 57)
+            FilePut(1, Time_HC(Loop_Number), Map_Header + 61)
 
             ' The name table has one 4-byte entry per MapID, not per loop index. For example,
             ' MapID 3 writes at Name_Pointers + 13. If two maps share a MapID, the later map's
             ' MapName wins. Europe has no name table, so nothing is written there.
             If EU_Region = "Yes" Then
             Else
-                FilePut(1, MapName(CShort(Loop_Number)), Name_Pointers + 1 + (4 * MapID(CShort(Loop_Number))))
+                FilePut(1, MapName(Loop_Number), Name_Pointers + 1 + (4 * MapID(Loop_Number)))
             End If
 
             ' Fixed 160-byte stride. Map 255 starts at Map_Region + 40800.
             Map_Header = Map_Header + 160
 
-            Loop_Number = CShort(Loop_Number + 1)
+            Loop_Number += 1
         Loop Until Loop_Number = 256
 
         FileClose(1)

@@ -265,12 +265,11 @@ Partial Public Class form_Main
                 box_Units1_Mov.Text = "0"
                 box_Units1_Ran.Text = "0"
             Else
-                ' CInt turns the stored value into an Integer and CStr writes it in decimal, so a
-                ' stored value of &H0A shows as 10.
-                box_Units1_Fir.Text = CStr(CInt(unit_Soldiers(1)))
-                box_Units1_Def.Text = CStr(CInt(unit_Soldiers(2)))
-                box_Units1_Mov.Text = CStr(CInt(unit_Soldiers(3)))
-                box_Units1_Ran.Text = CStr(CInt(unit_Soldiers(4)))
+                ' CStr writes the stored value in decimal, so a stored value of &H0A shows as 10.
+                box_Units1_Fir.Text = CStr(unit_Soldiers(1))
+                box_Units1_Def.Text = CStr(unit_Soldiers(2))
+                box_Units1_Mov.Text = CStr(unit_Soldiers(3))
+                box_Units1_Ran.Text = CStr(unit_Soldiers(4))
             End If
 
             ' Each unit from here repeats the same test against its own location box, so a unit's
@@ -283,10 +282,10 @@ Partial Public Class form_Main
             Else
                 ' Direct Vehicle values come from unit_Direct_Veh, filled by the reads at its own data
                 ' offset.
-                box_Units2_Fir.Text = CStr(CInt(unit_Direct_Veh(1)))
-                box_Units2_Def.Text = CStr(CInt(unit_Direct_Veh(2)))
-                box_Units2_Mov.Text = CStr(CInt(unit_Direct_Veh(3)))
-                box_Units2_Ran.Text = CStr(CInt(unit_Direct_Veh(4)))
+                box_Units2_Fir.Text = CStr(unit_Direct_Veh(1))
+                box_Units2_Def.Text = CStr(unit_Direct_Veh(2))
+                box_Units2_Mov.Text = CStr(unit_Direct_Veh(3))
+                box_Units2_Ran.Text = CStr(unit_Direct_Veh(4))
             End If
 
             If box_Units3.Text = "16E03C" Then
@@ -295,10 +294,10 @@ Partial Public Class form_Main
                 box_Units3_Mov.Text = "0"
                 box_Units3_Ran.Text = "0"
             Else
-                box_Units3_Fir.Text = CStr(CInt(unit_Indirect_Veh(1)))
-                box_Units3_Def.Text = CStr(CInt(unit_Indirect_Veh(2)))
-                box_Units3_Mov.Text = CStr(CInt(unit_Indirect_Veh(3)))
-                box_Units3_Ran.Text = CStr(CInt(unit_Indirect_Veh(4)))
+                box_Units3_Fir.Text = CStr(unit_Indirect_Veh(1))
+                box_Units3_Def.Text = CStr(unit_Indirect_Veh(2))
+                box_Units3_Mov.Text = CStr(unit_Indirect_Veh(3))
+                box_Units3_Ran.Text = CStr(unit_Indirect_Veh(4))
             End If
 
             If box_Units4.Text = "16E03C" Then
@@ -307,10 +306,10 @@ Partial Public Class form_Main
                 box_Units4_Mov.Text = "0"
                 box_Units4_Ran.Text = "0"
             Else
-                box_Units4_Fir.Text = CStr(CInt(unit_Planes(1)))
-                box_Units4_Def.Text = CStr(CInt(unit_Planes(2)))
-                box_Units4_Mov.Text = CStr(CInt(unit_Planes(3)))
-                box_Units4_Ran.Text = CStr(CInt(unit_Planes(4)))
+                box_Units4_Fir.Text = CStr(unit_Planes(1))
+                box_Units4_Def.Text = CStr(unit_Planes(2))
+                box_Units4_Mov.Text = CStr(unit_Planes(3))
+                box_Units4_Ran.Text = CStr(unit_Planes(4))
             End If
 
             If box_Units5.Text = "16E03C" Then
@@ -319,10 +318,10 @@ Partial Public Class form_Main
                 box_Units5_Mov.Text = "0"
                 box_Units5_Ran.Text = "0"
             Else
-                box_Units5_Fir.Text = CStr(CInt(unit_Copters(1)))
-                box_Units5_Def.Text = CStr(CInt(unit_Copters(2)))
-                box_Units5_Mov.Text = CStr(CInt(unit_Copters(3)))
-                box_Units5_Ran.Text = CStr(CInt(unit_Copters(4)))
+                box_Units5_Fir.Text = CStr(unit_Copters(1))
+                box_Units5_Def.Text = CStr(unit_Copters(2))
+                box_Units5_Mov.Text = CStr(unit_Copters(3))
+                box_Units5_Ran.Text = CStr(unit_Copters(4))
             End If
 
             If box_Units6.Text = "16E03C" Then
@@ -331,10 +330,10 @@ Partial Public Class form_Main
                 box_Units6_Mov.Text = "0"
                 box_Units6_Ran.Text = "0"
             Else
-                box_Units6_Fir.Text = CStr(CInt(unit_Navy(1)))
-                box_Units6_Def.Text = CStr(CInt(unit_Navy(2)))
-                box_Units6_Mov.Text = CStr(CInt(unit_Navy(3)))
-                box_Units6_Ran.Text = CStr(CInt(unit_Navy(4)))
+                box_Units6_Fir.Text = CStr(unit_Navy(1))
+                box_Units6_Def.Text = CStr(unit_Navy(2))
+                box_Units6_Mov.Text = CStr(unit_Navy(3))
+                box_Units6_Ran.Text = CStr(unit_Navy(4))
             End If
 
             If box_Units7.Text = "16E03C" Then
@@ -343,10 +342,10 @@ Partial Public Class form_Main
                 box_Units7_Mov.Text = "0"
                 box_Units7_Ran.Text = "0"
             Else
-                box_Units7_Fir.Text = CStr(CInt(unit_Oozium(1)))
-                box_Units7_Def.Text = CStr(CInt(unit_Oozium(2)))
-                box_Units7_Mov.Text = CStr(CInt(unit_Oozium(3)))
-                box_Units7_Ran.Text = CStr(CInt(unit_Oozium(4)))
+                box_Units7_Fir.Text = CStr(unit_Oozium(1))
+                box_Units7_Def.Text = CStr(unit_Oozium(2))
+                box_Units7_Mov.Text = CStr(unit_Oozium(3))
+                box_Units7_Ran.Text = CStr(unit_Oozium(4))
             End If
 
             If box_Units8.Text = "16E03C" Then
@@ -355,10 +354,10 @@ Partial Public Class form_Main
                 box_Units8_Mov.Text = "0"
                 box_Units8_Ran.Text = "0"
             Else
-                box_Units8_Fir.Text = CStr(CInt(unit_Direct_Com(1)))
-                box_Units8_Def.Text = CStr(CInt(unit_Direct_Com(2)))
-                box_Units8_Mov.Text = CStr(CInt(unit_Direct_Com(3)))
-                box_Units8_Ran.Text = CStr(CInt(unit_Direct_Com(4)))
+                box_Units8_Fir.Text = CStr(unit_Direct_Com(1))
+                box_Units8_Def.Text = CStr(unit_Direct_Com(2))
+                box_Units8_Mov.Text = CStr(unit_Direct_Com(3))
+                box_Units8_Ran.Text = CStr(unit_Direct_Com(4))
             End If
 
             If box_Units9.Text = "16E03C" Then
@@ -367,10 +366,10 @@ Partial Public Class form_Main
                 box_Units9_Mov.Text = "0"
                 box_Units9_Ran.Text = "0"
             Else
-                box_Units9_Fir.Text = CStr(CInt(unit_Indirect_Com(1)))
-                box_Units9_Def.Text = CStr(CInt(unit_Indirect_Com(2)))
-                box_Units9_Mov.Text = CStr(CInt(unit_Indirect_Com(3)))
-                box_Units9_Ran.Text = CStr(CInt(unit_Indirect_Com(4)))
+                box_Units9_Fir.Text = CStr(unit_Indirect_Com(1))
+                box_Units9_Def.Text = CStr(unit_Indirect_Com(2))
+                box_Units9_Mov.Text = CStr(unit_Indirect_Com(3))
+                box_Units9_Ran.Text = CStr(unit_Indirect_Com(4))
             End If
 
             If box_Units10.Text = "16E03C" Then
@@ -379,10 +378,10 @@ Partial Public Class form_Main
                 box_Units10_Mov.Text = "0"
                 box_Units10_Ran.Text = "0"
             Else
-                box_Units10_Fir.Text = CStr(CInt(unit_Transport(1)))
-                box_Units10_Def.Text = CStr(CInt(unit_Transport(2)))
-                box_Units10_Mov.Text = CStr(CInt(unit_Transport(3)))
-                box_Units10_Ran.Text = CStr(CInt(unit_Transport(4)))
+                box_Units10_Fir.Text = CStr(unit_Transport(1))
+                box_Units10_Def.Text = CStr(unit_Transport(2))
+                box_Units10_Mov.Text = CStr(unit_Transport(3))
+                box_Units10_Ran.Text = CStr(unit_Transport(4))
             End If
 
             ' Bomb is the last check; after it the stats for all eleven units are on screen.
@@ -392,10 +391,10 @@ Partial Public Class form_Main
                 box_Units11_Mov.Text = "0"
                 box_Units11_Ran.Text = "0"
             Else
-                box_Units11_Fir.Text = CStr(CInt(unit_Bomb(1)))
-                box_Units11_Def.Text = CStr(CInt(unit_Bomb(2)))
-                box_Units11_Mov.Text = CStr(CInt(unit_Bomb(3)))
-                box_Units11_Ran.Text = CStr(CInt(unit_Bomb(4)))
+                box_Units11_Fir.Text = CStr(unit_Bomb(1))
+                box_Units11_Def.Text = CStr(unit_Bomb(2))
+                box_Units11_Mov.Text = CStr(unit_Bomb(3))
+                box_Units11_Ran.Text = CStr(unit_Bomb(4))
             End If
 
         Finally
