@@ -206,12 +206,6 @@ Partial Public Class form_Main
             box_AI.Enabled = True
             box_Speed_NC.Enabled = True
             box_Speed_HC.Enabled = True
-            box_Name.Enabled = True
-            box_Top.Enabled = True
-            box_Deployed.Enabled = True
-            box_AI.Enabled = True
-            box_Speed_NC.Enabled = True
-            box_Speed_HC.Enabled = True
             box_Day_NC.Enabled = True
             box_Day_HC.Enabled = True
             box_Capt_NC.Enabled = True

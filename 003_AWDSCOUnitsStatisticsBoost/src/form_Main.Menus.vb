@@ -65,8 +65,7 @@ Partial Public Class form_Main
     Private Sub menu_Arm_Click(sender As Object, e As EventArgs) Handles menu_Arm.Click
         ' A file dialog returns only OK or Cancel, so any result other than Cancel goes on to
         ' enable the controls.
-        Dim buttonClicked As DialogResult = Over_Arm.ShowDialog()
-        If buttonClicked = DialogResult.Cancel Then
+        If Over_Arm.ShowDialog() = DialogResult.Cancel Then
             Exit Sub
         Else
             Try
