@@ -30,7 +30,7 @@ Partial Class form_Main
         Me.Label1 = New System.Windows.Forms.Label()
         Me.PointerNum = New System.Windows.Forms.NumericUpDown()
         Me.Text_Offset = New System.Windows.Forms.TextBox()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Overlay_Offset = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -106,17 +106,17 @@ Partial Class form_Main
         Me.Text_Offset.Text = "0"
         Me.Text_Offset.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'TextBox1
+        'Overlay_Offset
         '
-        Me.TextBox1.Font = New System.Drawing.Font("Consolas", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox1.Location = New System.Drawing.Point(264, 184)
-        Me.TextBox1.MaxLength = 8
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.ReadOnly = True
-        Me.TextBox1.Size = New System.Drawing.Size(128, 27)
-        Me.TextBox1.TabIndex = 215
-        Me.TextBox1.Text = "0"
-        Me.TextBox1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Overlay_Offset.Font = New System.Drawing.Font("Consolas", 10.2!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Overlay_Offset.Location = New System.Drawing.Point(264, 184)
+        Me.Overlay_Offset.MaxLength = 8
+        Me.Overlay_Offset.Name = "Overlay_Offset"
+        Me.Overlay_Offset.ReadOnly = True
+        Me.Overlay_Offset.Size = New System.Drawing.Size(128, 27)
+        Me.Overlay_Offset.TabIndex = 215
+        Me.Overlay_Offset.Text = "0"
+        Me.Overlay_Offset.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label2
         '
@@ -171,7 +171,7 @@ Partial Class form_Main
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Overlay_Offset)
         Me.Controls.Add(Me.Text_Offset)
         Me.Controls.Add(Me.PointerNum)
         Me.Controls.Add(Me.Label1)
@@ -196,7 +196,7 @@ Partial Class form_Main
     Friend WithEvents Label1 As Label
     Friend WithEvents PointerNum As NumericUpDown
     Friend WithEvents Text_Offset As TextBox
-    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents Overlay_Offset As TextBox
     Friend WithEvents Label2 As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label

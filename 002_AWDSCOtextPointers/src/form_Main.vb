@@ -23,7 +23,7 @@ Public Class form_Main
     Public About_Title As String
     Public About_Message As String
 
-    Private Sub form_AWDS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub form_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles Me.Load
         text_English.text_Form()
         ' This must run after text_Form has filled the list; the change event it raises exits
@@ -97,7 +97,7 @@ Public Class form_Main
 
         Text_Offset.Text = Hex(Selected_Pointed)
         ' A pointer below Region_Game gives a negative result, which Hex shows as eight digits.
-        TextBox1.Text = Hex(Selected_Pointed - Region_Game)
+        Overlay_Offset.Text = Hex(Selected_Pointed - Region_Game)
     End Sub
 
     Private Sub drop_group_SelectedIndexChanged(sender As Object, e As EventArgs) Handles drop_group.SelectedIndexChanged

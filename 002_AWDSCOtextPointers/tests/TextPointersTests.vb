@@ -56,7 +56,7 @@ Public Class TextPointersTests
             Assert.True(form_Main.drop_group.Enabled)
             Assert.True(form_Main.PointerNum.Enabled)
             Assert.Equal(Hex(36361568 + &H100), form_Main.Text_Offset.Text)
-            Assert.Equal("100", form_Main.TextBox1.Text)
+            Assert.Equal("100", form_Main.Overlay_Offset.Text)
         Finally
             My.Forms.form_Main = Nothing
         End Try
@@ -69,7 +69,7 @@ Public Class TextPointersTests
             Open_Overlay(Make_Overlay(Group2 + 16))
             form_Main.PointerNum.Value = 3
             Assert.Equal(Hex(36361568 + &H103), form_Main.Text_Offset.Text)
-            Assert.Equal("103", form_Main.TextBox1.Text)
+            Assert.Equal("103", form_Main.Overlay_Offset.Text)
         Finally
             My.Forms.form_Main = Nothing
         End Try
@@ -81,7 +81,7 @@ Public Class TextPointersTests
         Try
             Open_Overlay(Make_Overlay(Group2 + 16))
             form_Main.drop_group.SelectedIndex = 1
-            Assert.Equal("200", form_Main.TextBox1.Text)
+            Assert.Equal("200", form_Main.Overlay_Offset.Text)
         Finally
             My.Forms.form_Main = Nothing
         End Try
