@@ -4,8 +4,6 @@ Partial Public Class form_Main
 
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     Private Sub Save_Click(sender            As Object,
                            e                 As EventArgs) Handles Save.Click
 
@@ -243,7 +241,6 @@ Partial Public Class form_Main
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally makes sure the base form is disposed even if disposing the components throws.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

@@ -9,19 +9,11 @@ Partial Public Class form_Main
     Public Region_Title_US As String
     Public Region_Title_EU As String
     Public Region_Title_JP As String
-    ''' <summary>
-    ''' These Long fields are 64-bit, so positions stored in them are not capped at the
-    ''' 2,147,483,647 limit of an Integer.
-    ''' </summary>
     Public Map_Header As Long
     Public Map_Region As Long
     Public Name_Pointers As Long
     Public Name_Region As Long
     Public Overlay_Region As Long
-    ''' <summary>
-    ''' Loop_Number and Map_Selected are Short, so they cannot go past 32767. Assigning a larger
-    ''' value through a checked conversion throws an OverflowException.
-    ''' </summary>
     Public Loop_Number As Short
     Public Map_Selected As Short
     Public EU_Region As String

@@ -44,8 +44,6 @@ Module text_English
         form_Main.About_Title = "About"
         form_Main.About_Message = "Advance Wars Dual Strike - Map Header Editor" & vbNewLine & "Version 1.0" & vbNewLine & vbNewLine & "Created by ExampleModder"
 
-        ' Every member reference below that starts with a dot resolves against form_Main, which is
-        ' evaluated once for the whole block.
         With form_Main
 
             ' Add items to drop-down menus

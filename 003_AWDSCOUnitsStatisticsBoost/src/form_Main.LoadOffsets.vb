@@ -32,10 +32,7 @@ Partial Public Class form_Main
         'It's unimportant what changes, load_CO_Offsets will always load the CO's current units offsets.
         Select Case DirectCast(list_When.SelectedItem, ItemData.ValueDescriptionPair).Value
             ' The Value of the selected list_When pair picks the state, and only 1, 2 and 3 are
-            ' handled, so any other value leaves the frame caption as it was. An item that is not
-            ' a ValueDescriptionPair makes DirectCast throw InvalidCastException, and a missing
-            ' selection makes reading Value throw NullReferenceException, both before any file
-            ' work starts.
+            ' handled, so any other value leaves the frame caption as it was.
             Case 1
                 ' The caption is Loaded1, then the CO name from drop_CO, then the suffix for this
                 ' state; states 2 and 3 use Loaded3 and Loaded4 instead.

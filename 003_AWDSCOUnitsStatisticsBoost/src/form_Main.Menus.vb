@@ -73,8 +73,6 @@ Partial Public Class form_Main
                 list_When.Enabled = True
                 button_Load.Enabled = True
             Catch ex As Exception
-                ' On any exception, closes VB file number 1, shows Error_Message, then ends the
-                ' whole application.
                 FileClose(1)
                 MessageBox.Show(Error_Message, Error_Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Application.Exit()

@@ -213,16 +213,9 @@ Partial Public Class form_Main
 
 #Region "Form Garbage I Didn't Write And Probably Never Will"
 
-    ''' <summary>
-    ''' Dispose comes before the form's control fields: components is released here, then the base
-    ''' form cleans up its own resources.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(disposing As Boolean)
-        ' Finally makes the base Dispose run even if disposing components throws.
         Try
-            ' components is disposed only on an explicit Dispose, where disposing is True, and not
-            ' from the finalizer path.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

@@ -2,10 +2,6 @@
 Partial Public Class form_Main
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Region titles are public String fields, so they stay Nothing until something assigns them,
-    ''' and any control shown one before then would display blank text.
-    ''' </summary>
     Public Region_Title_US As String
     Public Region_Title_EU As String
     Public Region_Title_JP As String
@@ -24,32 +20,17 @@ Partial Public Class form_Main
     Public About_Title As String
     Public About_Message As String
 
-    ''' <summary>
-    ''' The four Loaded strings are plain public fields with no bounds or defaults, so any code that
-    ''' joins them must allow for Nothing.
-    ''' </summary>
     Public Loaded1 As String
     Public Loaded2 As String
     Public Loaded3 As String
     Public Loaded4 As String
 
-    ''' <summary>
-    ''' These three sizes and the region value are Long, unlike the Integer offsets below. Mixing
-    ''' them in arithmetic widens the result to Long, which then needs an explicit conversion to go
-    ''' back into an Integer. All three start at 0.
-    ''' </summary>
     Public Overlay_Region As Long
     Public Overlay_Size As Long
     Public Arm_Size As Long
 
-    ''' <summary>
-    ''' CO_Offset is an Integer field that starts at 0 until assigned.
-    ''' </summary>
     Public CO_Offset As Integer
 
-    ''' <summary>
-    ''' Offset_ARM9 is an Integer that defaults to 0 until assigned.
-    ''' </summary>
     Public Offset_ARM9 As Integer
 
     ''' <summary>

@@ -109,8 +109,7 @@ Module text_English
         form_Main.Error_Title = "!!ERROR!!"
         form_Main.Save_Message = "The data has been saved!"
         form_Main.Only_Message = "No data saved!"
-        ' Lines are joined with vbCrLf. The doubled vbCrLf leaves a blank line before the closing
-        ' sentence, and the trailing "+" on each line lets the expression continue across lines.
+        ' The doubled vbCrLf leaves a blank line before the closing sentence.
         form_Main.Error_Message = "You have either:" + vbCrLf +
             "- opened the incorrect overlay file." + vbCrLf +
             "- have the overlay opened in another utility." + vbCrLf + vbCrLf +
